@@ -10,7 +10,7 @@ Public Class Form1
         If File.Exists(Application.StartupPath & "\W8Clockv2Settings.txt") Then
             Try
                 Dim FILE_NAME As String = Application.StartupPath & "\W8Clockv2Settings.txt"
-                Dim objReader As New StreamReader(FILE_NAME)
+                Dim objReader As New StringReader(File.ReadAllText(FILE_NAME))
                 ' The colour lines are read after the theme name, so the saved colours replace
                 ' whatever a theme change would set.
                 cbotheme.Text = objReader.ReadLine
