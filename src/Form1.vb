@@ -166,19 +166,19 @@ Public Class Form1
                 If rkey Is Nothing Then
                     Exit Sub
                 End If
-                Dim oldkey As Object = Registry.Users.OpenSubKey(".Default\Control Panel\Desktop", True).GetValue("SCRNSAVE.EXE")
+                Dim oldkey As Object = rkey.GetValue("SCRNSAVE.EXE")
+                rkey.Close()
                 If oldkey Is Nothing Then
                     Exit Sub
                 End If
 
 
                 Dim myRegistrys As RegistryKey = Registry.Users.OpenSubKey(".Default\Control Panel\Desktop", True)
-                ' DeleteValue throws if a value is missing, for example when only SCRNSAVE.EXE
-                ' exists. That lands in the Catch below and shows the UAC message.
+                ' A value that is missing, for example when only SCRNSAVE.EXE exists, is skipped.
                 myRegistrys.DeleteValue("SCRNSAVE.EXE")
-                myRegistrys.DeleteValue("ScreenSaveActive")
-                myRegistrys.DeleteValue("ScreenSaveIsSecure")
-                myRegistrys.DeleteValue("ScreenSaveTimeOut")
+                myRegistrys.DeleteValue("ScreenSaveActive", False)
+                myRegistrys.DeleteValue("ScreenSaveIsSecure", False)
+                myRegistrys.DeleteValue("ScreenSaveTimeOut", False)
                 myRegistrys.Close()
 
             End If
